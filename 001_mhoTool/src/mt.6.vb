@@ -72,7 +72,7 @@ Partial Public Class mt
         dlStart = 1
         File.Delete(XmlFilePath)
         Dim dlTask As Task = Task.Factory.StartNew(Sub()
-                                                       downloadFile(XmlUrl, XmlFilePath)
+                                                       downloadFile(XmlFileUrl, XmlFilePath)
                                                    End Sub)
     End Sub
 
@@ -168,6 +168,11 @@ Partial Public Class mt
             '标题后面显示
             setTitle()
         End If
+    End Sub
+
+    Public Delegate Sub myInvoke()
+    Private Sub closeFOR()
+        Me.Close()
     End Sub
 
     ''文件不存在 文件大小为0 返回错误

@@ -655,7 +655,6 @@ Partial Class mt
         Me.BBS1.DataMember = "ball"
         Me.BBS1.DataSource = Me.MhotDataSet
         Me.BBS1.Filter = "e=1"
-        Me.BBS1.Sort = "name"
         '
         'TextBox2
         '
@@ -2896,6 +2895,7 @@ Partial Class mt
         CType(Me.SBS4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SBS2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BBS1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BBS1.Sort = "name"
         Me.GroupBox4.ResumeLayout(False)
         CType(Me.DGV1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DGV_sCap, System.ComponentModel.ISupportInitialize).EndInit()
