@@ -55,4 +55,197 @@ Public Class MainWindowTests
             File.Move(db & ".away", db)
         End Try
     End Sub
+
+    ''' <summary>Ticks skill box n and picks the skill with that id, as a user does in the window.</summary>
+    Friend Shared Sub PickSkill(ByVal f As mt, ByVal n As Integer, ByVal id As Short)
+        Dim box As ComboBox = {f.CB_S1, f.CB_S2, f.CB_S3, f.CB_S4}(n - 1)
+        box.SelectedValue = id
+        Dim tick As CheckBox = {f.CB_skill1, f.CB_skill2, f.CB_skill3, f.CB_skill4}(n - 1)
+        tick.Checked = True
+        f.changeSkill()
+    End Sub
+
+    Friend Shared Function Names(ByVal list As BindingSource) As String()
+        Return Enumerable.Range(0, list.Count).Select(Function(i) CStr(list(i)("name"))).ToArray()
+    End Function
+
+    ''' <summary>Clicks the piece at row of part list n, as a left click on that list does.</summary>
+    Friend Shared Sub PickPiece(ByVal f As mt, ByVal n As Integer, ByVal row As Integer)
+        Dim grid As DataGridView = {f.DGV_E1, f.DGV_E2, f.DGV_E3, f.DGV_E4, f.DGV_E5}(n - 1)
+        Dim list As BindingSource = {f.ES1, f.ES2, f.ES3, f.ES4, f.ES5}(n - 1)
+        list.Position = row
+        Ui.CallPrivate(f, "DGV_E1_CellMouseClick", grid, Ui.CellMouse(0, row))
+    End Sub
+
+    <Fact>
+    Sub M2_ArmourSearchBySkillsClassNameAndSlots()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       f.T_s1.Text = "gj"
+                       Assert.Equal("攻击", f.CB_S1.Text)
+                       PickSkill(f, 1, 1)
+                       PickSkill(f, 2, 4)
+                       Assert.Equal({"河狸远头盔", "速龙远头盔", "野猪远头盔", "怪鸟远头盔", "铁甲远头盔"}, Names(f.ES1))
+                       ' The value column: 攻击+2 and 会心+1 over v1=1, plus one slot worth v1/v1 for the one-hole piece.
+                       Assert.Equal(4.0!, CSng(f.DGV_E1(1, 0).Value))
+                       f.RB_jj.Checked = True
+                       Assert.Equal({"河狸远护腿", "铁甲远护腿"}, Names(f.ES5))
+                       f.CB_hole3.Checked = True
+                       Assert.Equal({"野猪远铠甲"}, Names(f.ES2))
+                       f.CB_hole3.Checked = False
+                       f.T_equipName.Text = "tj"
+                       f.CB_equipName.Checked = True
+                       Assert.Equal({"铁甲远腕甲"}, Names(f.ES3))
+                       boxes.Answer = DialogResult.No
+                       f.CB_equipName.Checked = False
+                       f.RB_jc.Checked = True
+                       Assert.True(boxes.Has("您变更了职业"))
+                       Assert.Empty(Names(f.ES4))
+                       PickSkill(f, 3, 2)
+                       f.RB_bj.Checked = True
+                       Assert.Equal({"河狸近腰甲", "怪鸟近腰甲"}, Names(f.ES4))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub M3_BuildASetWithMaterialsAndAClassWarning()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes(DialogResult.No)
+                       Dim f As mt = Start()
+                       PickSkill(f, 1, 1)
+                       PickPiece(f, 1, 0)
+                       Assert.Equal("远-头", f.DGV_equip(0, 0).Value)
+                       Assert.Equal("河狸远头盔", f.DGV_equip(1, 0).Value)
+                       Assert.Equal("攻击 2", f.DGV_equip(2, 0).Value)
+                       Assert.Equal("铁矿石*2", f.DGV_cl(1, 0).Value)
+                       Assert.Equal(Color.Black, f.DGV_cl.Rows(0).Cells(1).Style.ForeColor)
+                       Assert.Equal("河狸兽的皮*1", f.DGV_cl(2, 0).Value)
+                       Assert.Equal(Color.Red, f.DGV_cl.Rows(0).Cells(2).Style.ForeColor)
+
+                       f.RB_jc.Checked = True
+                       PickSkill(f, 2, 2)
+                       PickPiece(f, 2, 0)
+                       Assert.True(boxes.Has("您选择的防具职业和防具表里其他防具的职业不同"))
+                       Assert.Equal("胸", f.DGV_equip(0, 1).Value)
+                       boxes.Answer = DialogResult.Yes
+                       PickPiece(f, 2, 0)
+                       Assert.Equal("河狸近铠甲", f.DGV_equip(1, 1).Value)
+
+                       Ui.CallPrivate(f, "DGV_equip_CellMouseClick", f.DGV_equip, Ui.CellMouse(1, 0, MouseButtons.Right))
+                       Assert.Equal("", f.DGV_equip(1, 0).Value)
+
+                       Ui.CallPrivate(f, "DGV_cl_CellMouseClick", f.DGV_cl, Ui.CellMouse(1, 1))
+                       Dim search As F_search = mhoTool.My.MyProject.Forms.F_search
+                       Assert.True(search.Visible)
+                       Assert.Equal("河狸兽的鳞片", search.T_materialName.Text)
+                       Assert.Equal(1, search.BS_Material.Count)
+                   End Using
+               End Sub)
+    End Sub
+
+    Private Shared Function Totals(ByVal f As mt) As Dictionary(Of String, String)
+        Return f.DGV1.Rows.Cast(Of DataGridViewRow)().ToDictionary(Function(r) CStr(r.Cells(0).Value), Function(r) CStr(r.Cells(8).Value & " " & r.Cells(9).Value))
+    End Function
+
+    <Fact>
+    Sub M4_SkillTotalsNameTheActivatedSkillAndShowTheLevels()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       PickSkill(f, 1, 1)
+                       For part As Integer = 1 To 5
+                           PickPiece(f, part, 0)
+                       Next
+                       Dim sums = Totals(f)
+                       Assert.Equal("10 攻击力UP【小】", sums("攻击"))
+                       Assert.Equal("10 体力+20", sums("体力"))
+                       Assert.Equal("5 ", sums("会心"))
+
+                       Dim row As Integer = f.DGV1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "攻击").Index
+                       Ui.CallPrivate(f, "DGV1_CellMouseClick", f.DGV1, Ui.CellMouse(0, row))
+                       Assert.Equal(3, f.DGV_sCap.Rows.Count)
+                       Assert.Equal("攻击力", f.DGV_sCap(0, 0).Value)
+                       Assert.Equal({"攻击力UP【小】", "攻击力UP【中】", "攻击力DOWN【小】"}, f.DGV_sCap.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(2).Value)).ToArray())
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub M5_JewelsArePickedPlacedCountedAndCleared()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       PickSkill(f, 1, 1)
+                       PickPiece(f, 1, 0)
+                       f.T_ball.Text = "gjz"
+                       Assert.Equal(2, f.BBS1.Count)
+                       f.CB_ball.SelectedValue = CShort(2)
+                       Assert.Equal("属性：攻击+3 防御-1", f.L_ballData.Text)
+                       Assert.Equal("河狸兽的皮*1", f.L_cl1.Text)
+                       Assert.Equal("高级技能珠素材券*1", f.L_cl3.Text)
+
+                       Ui.CallPrivate(f, "L_cl1_LinkClicked", f.L_cl1, New LinkLabelLinkClickedEventArgs(Nothing))
+                       Dim search As F_search = mhoTool.My.MyProject.Forms.F_search
+                       Assert.True(search.Visible)
+                       Assert.Equal("河狸兽的皮", search.T_materialName.Text)
+
+                       Ui.CallPrivate(f, "Button1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Left))
+                       Assert.Equal("攻击珠【2】", f.B_b1.Text)
+                       Assert.Equal("技能珠(2/1)", f.GB_ball.Text)
+                       Assert.Equal(Color.Red, f.GB_ball.ForeColor)
+                       Assert.Equal("5 ", Totals(f)("攻击").Split(" "c)(0) & " ")
+
+                       f.CB_ball.SelectedValue = CShort(1)
+                       Ui.CallPrivate(f, "Button1_MouseUp", f.B_b2, Ui.Mouse(MouseButtons.Left))
+                       f.NUD_b2.Value = 2
+                       Ui.CallPrivate(f, "Button1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Right))
+                       Assert.Equal("", f.B_b1.Text)
+                       Assert.Equal("技能珠(2/1)", f.GB_ball.Text)
+                       Assert.Equal("4 ", Totals(f)("攻击").Split(" "c)(0) & " ")
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub M6_TalismanSkillsArePlacedWithAValueAndCleared()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       f.T_stone.Text = "hx"
+                       Assert.Equal("会心", f.CB_stone.Text)
+                       Assert.Equal("上限 6", f.L_stoneMAX.Text)
+                       Ui.CallPrivate(f, "B_S1_MouseUp", f.B_S1, Ui.Mouse(MouseButtons.Left))
+                       Assert.Equal("会心", f.B_S1.Text)
+                       Assert.Equal(6D, f.NUD_S1.Maximum)
+                       f.NUD_S1.Value = 5
+                       Assert.Equal("5 ", Totals(f)("会心"))
+                       f.T_stone.Text = "gj"
+                       Ui.CallPrivate(f, "B_S2_MouseUp", f.B_S2, Ui.Mouse(MouseButtons.Left))
+                       f.NUD_S2.Value = 7
+                       Assert.Equal("7 ", Totals(f)("攻击"))
+                       Ui.CallPrivate(f, "B_S1_MouseUp", f.B_S1, Ui.Mouse(MouseButtons.Right))
+                       Assert.Equal("", f.B_S1.Text)
+                       Assert.False(Totals(f).ContainsKey("会心"))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub M7_WeaponBoxSuggestsByNameOrPinyin()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       f.T_weapon.Text = "ps"
+                       Assert.True(f.LB_weapon.Visible)
+                       Assert.Equal(2, f.BS_Weapon.Count)
+                       f.T_weapon.Text = "大剑"
+                       Assert.Equal(1, f.BS_Weapon.Count)
+                       Ui.CallPrivate(f, "LB_weapon_Click", f.LB_weapon, EventArgs.Empty)
+                       Assert.Equal("大剑·铁", f.T_weapon.Text)
+                       Assert.False(f.LB_weapon.Visible)
+                   End Using
+               End Sub)
+    End Sub
 End Class

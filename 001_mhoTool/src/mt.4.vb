@@ -149,7 +149,7 @@ Partial Public Class mt
         ES3.Filter = wherecodeAll & " and part='腕'"
         ES4.Filter = wherecodeAll & " and part='腰'"
         ES5.Filter = wherecodeAll & " and part='腿'"
-
+        For i As Integer = 1 To 5 : setValue(i) : Next
         getSkillCount()
     End Sub
     Private Sub CB_S1_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CB_S1.SelectedValueChanged

@@ -306,6 +306,18 @@ Partial Public Class mt
         F_search.T_materialName.Text = temp(0)
     End Sub
 
+    Private Sub L_cl1_LinkClicked(sender As Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles L_cl1.LinkClicked
+        If L_cl1.Text = "" Then Exit Sub
+        F_search.Visible = True
+        F_search.TabControl1.SelectedIndex = 0
+        F_search.RB_materialName.Checked = True
+        F_search.T_materialName.Text = Split(L_cl1.Text, "*")(0)
+    End Sub
+
+    Private Sub DGV_cl_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_cl.CellContentClick
+        DGV_cl.ClearSelection()
+    End Sub
+
     Private Sub DGV_E1_CellMouseEnter(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV_E1.CellMouseEnter, DGV_E5.CellMouseEnter, DGV_E4.CellMouseEnter, DGV_E3.CellMouseEnter, DGV_E2.CellMouseEnter
         '编辑悬浮显示信息
         '获取鼠标所在的单元格所在的行
