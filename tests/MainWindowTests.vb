@@ -248,4 +248,258 @@ Public Class MainWindowTests
                    End Using
                End Sub)
     End Sub
+
+    Private Shared Function TempFolder() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "mhotool-tests-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Return dir
+    End Function
+
+    ''' <summary>A set with two pieces, jewels in slots 1 and 6, a talisman skill and its texts.</summary>
+    Private Shared Sub BuildSet(ByVal f As mt)
+        PickSkill(f, 1, 1)
+        PickPiece(f, 1, 0)
+        PickPiece(f, 2, 2)
+        f.CB_ball.SelectedValue = CShort(1)
+        Ui.CallPrivate(f, "Button1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Left))
+        f.NUD_b1.Value = 2
+        f.CB_ball.SelectedValue = CShort(5)
+        Ui.CallPrivate(f, "Button1_MouseUp", f.B_b6, Ui.Mouse(MouseButtons.Left))
+        f.T_stone.Text = "gj"
+        Ui.CallPrivate(f, "B_S1_MouseUp", f.B_S1, Ui.Mouse(MouseButtons.Left))
+        f.NUD_S1.Value = 3
+        f.T_name.Text = "测试配方"
+        f.T_user.Text = "猎人"
+        f.T_cap.Text = "说明"
+    End Sub
+
+    <Fact>
+    Sub M8_RecipeFilesAreSavedAsNewedLoadedAndSaved()
+        Dim dir As String = TempFolder()
+        Dim file As String = Path.Combine(dir, "测试配方.mt")
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       BuildSet(f)
+                       boxes.FileName = file
+                       f.另存为ToolStripMenuItem.PerformClick()
+                       Assert.True(IO.File.Exists(file))
+                       Assert.True(boxes.Has("保存成功"))
+                       Assert.True(Ui.WaitFor(Function() f.Text.Contains("测试配方.mt - ")))
+
+                       f.新建配方ToolStripMenuItem.PerformClick()
+                       Assert.Equal("", f.DGV_equip(1, 0).Value)
+                       Assert.Equal("", f.B_b1.Text)
+                       Assert.True(Ui.WaitFor(Function() f.Text.StartsWith("新配方 - ")))
+
+                       f.读取ToolStripMenuItem.PerformClick()
+                       Assert.True(boxes.Has("配方读取完毕。"))
+                       Assert.Equal("测试配方", f.T_name.Text)
+                       Assert.Equal("河狸远头盔", f.DGV_equip(1, 0).Value)
+                       Assert.Equal("野猪远铠甲", f.DGV_equip(1, 1).Value)
+                       Assert.Equal("大野猪王的毛皮*1", f.DGV_cl(1, 1).Value)
+                       Assert.Equal(Color.Red, f.DGV_cl.Rows(1).Cells(1).Style.ForeColor)
+                       Assert.Equal("攻击珠【1】", f.B_b1.Text)
+                       Assert.Equal(2D, f.NUD_b1.Value)
+                       Assert.Equal("防御珠【1】", f.B_b6.Text)
+                       Assert.Equal("攻击", f.B_S1.Text)
+                       Assert.Equal(3D, f.NUD_S1.Value)
+                       Assert.Equal("10 攻击力UP【小】", Totals(f)("攻击"))
+
+                       f.T_name.Text = "改过的配方"
+                       f.保存ToolStripMenuItem.PerformClick()
+                       Assert.Equal("改过的配方", IO.File.ReadAllText(file).Split("|"c)(1))
+                   End Using
+               End Sub)
+        Directory.Delete(dir, True)
+    End Sub
+
+    <Fact>
+    Sub M8_AFileGivenOnTheCommandLineOpensAtStart()
+        Dim dir As String = TempFolder()
+        Dim file As String = Path.Combine(dir, "命令行配方.mt")
+        IO.File.WriteAllText(file, "头|命令行配方|猎人||说明|1|0|0|0|0|0|1|0|1|0|1|0|1|0|1|0|0|0|0")
+        Dim program As Process = Process.Start(New ProcessStartInfo("mono", "MHOTOOL.exe """ & file & """") With {.WorkingDirectory = Folder, .UseShellExecute = False})
+        Try
+            Dim windows As String = ""
+            Dim until As Date = Now.AddSeconds(40)
+            Do While Now < until And Not (windows.Contains("""提醒""") And windows.Contains("命令行配方.mt - "))
+                Threading.Thread.Sleep(500)
+                Dim lister As Process = Process.Start(New ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                windows = lister.StandardOutput.ReadToEnd()
+                lister.WaitForExit()
+            Loop
+            Assert.Contains("""提醒""", windows)
+            Assert.Contains("命令行配方.mt - ", windows)
+        Finally
+            program.Kill()
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Sub LoadingAMissingRecipeFileSaysSoAndKeepsTheSet()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       BuildSet(f)
+                       f.loadFormura(Path.Combine(Folder, "没有这个配方.mt"))
+                       Assert.Equal(2, boxes.Texts.Where(Function(t) t.Contains("未找到配方文件，请确认文件是否存在。")).Count())
+                       Assert.Equal("河狸远头盔", f.DGV_equip(1, 0).Value)
+                       Assert.Equal("测试配方", f.T_name.Text)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub TheRecipeFileKeepsItsFieldOrderAndOlderFilesWithoutJewelsSixAndSevenLoad()
+        Dim dir As String = TempFolder()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       BuildSet(f)
+                       Dim fields As String() = f.saveData().Split("|"c)
+                       Assert.Equal(28, fields.Length)
+                       Assert.Equal({"测试配方", "猎人", "", "说明"}, fields.Skip(1).Take(4).ToArray())
+                       Assert.Equal({"1", "8", "0", "0", "0"}, fields.Skip(5).Take(5).ToArray())
+                       Assert.Equal({"1", "2", "0", "0"}, fields.Skip(10).Take(4).ToArray())
+                       Assert.Equal({"1", "3", "0", "0"}, fields.Skip(20).Take(4).ToArray())
+                       Assert.Equal({"5", "1", "0", "0"}, fields.Skip(24).Take(4).ToArray())
+
+                       Dim older As String = Path.Combine(dir, "旧配方.mt")
+                       IO.File.WriteAllText(older, String.Join("|", fields.Take(24)))
+                       f.loadFormura(older)
+                       Assert.Equal("攻击珠【1】", f.B_b1.Text)
+                       Assert.Equal("", f.B_b6.Text)
+                       Assert.Equal("攻击", f.B_S1.Text)
+                   End Using
+               End Sub)
+        Directory.Delete(dir, True)
+    End Sub
+
+    <Fact>
+    Sub M10_MenusOpenTheLookupsKeepTheWindowOnTopAssociateAndExit()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       Dim forms = mhoTool.My.MyProject.Forms
+                       f.武器查询ToolStripMenuItem.PerformClick()
+                       Assert.True(forms.weapon.Visible)
+                       For Each item In {f.素材查询ToolStripMenuItem, f.护石上限查询ToolStripMenuItem, f.怪物肉质查询ToolStripMenuItem}.Select(Function(m, i) New With {m, i})
+                           item.m.PerformClick()
+                           Assert.True(forms.F_search.Visible)
+                           Assert.Equal(item.i, forms.F_search.TabControl1.SelectedIndex)
+                       Next
+                       Ui.CallPrivate(f, "自动装配器ToolStripMenuItem_MouseUp", f.自动装配器ToolStripMenuItem, Ui.Mouse(MouseButtons.Right))
+                       Assert.True(forms.F_auto.Visible)
+                       f.关于ToolStripMenuItem.PerformClick()
+                       Assert.True(forms.about.Visible)
+
+                       f.窗口始终在最前面ToolStripMenuItem.PerformClick()
+                       Assert.True(f.TopMost)
+                       f.窗口始终在最前面ToolStripMenuItem1.PerformClick()
+                       Assert.False(f.TopMost)
+                       Assert.False(f.窗口始终在最前面ToolStripMenuItem1.Checked)
+
+                       f.关联配方文件ToolStripMenuItem.PerformClick()
+                       Assert.True(boxes.Has("关联成功。"))
+                       Assert.Equal("mhotool", Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(".mt").GetValue(""))
+
+                       f.退出ToolStripMenuItem.PerformClick()
+                       Assert.True(Ui.WaitFor(Function() f.IsDisposed OrElse Not f.Visible))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub M10_HelpOpensTheTwoTextsThatShipBesideTheExe()
+        For Each name In {"使用环境和使用方法.txt", "更新日志.txt"}
+            Assert.NotEmpty(IO.File.ReadAllText(Path.Combine(Folder, name)))
+        Next
+        Assert.Contains("V1.0.0.0", IO.File.ReadAllText(Path.Combine(Folder, "更新日志.txt")))
+        ' The test host's own folder is Application.StartupPath here, and it holds neither text, so
+        ' each menu item reports the file that it tried to open.
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       f.使用说明ToolStripMenuItem.PerformClick()
+                       f.更新履历ToolStripMenuItem.PerformClick()
+                       Assert.True(boxes.Has(Application.StartupPath & "\使用环境和使用方法.txt]"))
+                       Assert.True(boxes.Has(Application.StartupPath & "\更新日志.txt]"))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub GetSPFStepsTotalsToFivesAndDropsTotalsUnderTen()
+        Ui.Run(Sub()
+                   Dim f As New mt()
+                   Assert.Equal({10L, 15L, -10L, 0L, 0L, 0L}, {13L, 19L, -12L, -7L, 9L, -9L}.Select(Function(total) f.getSPF(total)).ToArray())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub GetValueAddsTheWantedSkillsAndTheBestSlotOnce()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       PickSkill(f, 1, 1)
+                       PickSkill(f, 2, 3)
+                       ' 怪鸟远头盔: 攻击+2, 体力+3 and no slot.
+                       Assert.Equal(5.0!, f.getValue(f.ES1(3)))
+                       ' 野猪远头盔: 攻击+3, 体力+2 and three slots, each skill's v3/v1 is 5: counted once.
+                       Assert.Equal(10.0!, f.getValue(f.ES1(2)))
+                       PickSkill(f, 3, 5)
+                       Assert.Equal(8.0!, f.getValue(f.ES1(2)))
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub CheckBallFitsJewelsByLevelAndBySize()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       PickSkill(f, 1, 1)
+                       PickPiece(f, 1, 1)
+                       PickPiece(f, 2, 0)
+                       ' Pieces with two slots and one slot: room for three, but no level-3 slot.
+                       f.CB_ball.SelectedValue = CShort(4)
+                       Ui.CallPrivate(f, "Button1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Left))
+                       Assert.False(f.checkBall())
+                       Assert.Equal(Color.Red, f.GB_ball.ForeColor)
+                       f.CB_ball.SelectedValue = CShort(2)
+                       Ui.CallPrivate(f, "Button1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Left))
+                       f.CB_ball.SelectedValue = CShort(1)
+                       Ui.CallPrivate(f, "Button1_MouseUp", f.B_b2, Ui.Mouse(MouseButtons.Left))
+                       Assert.True(f.checkBall())
+                       Assert.Equal(Color.Black, f.GB_ball.ForeColor)
+                       f.NUD_b2.Value = 2
+                       Assert.False(f.checkBall())
+                       PickPiece(f, 3, 2)
+                       Assert.True(f.checkBall())
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub TheSkillFilterJoinsTickedSkillsByUnionOrIntersection()
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       PickSkill(f, 1, 2)
+                       PickSkill(f, 2, 4)
+                       Assert.Equal({"河狸远头盔", "速龙远头盔", "铁甲远头盔"}, Names(f.ES1))
+                       f.RB_jj.Checked = True
+                       Assert.Empty(Names(f.ES1))
+                       f.CB_skill1.Checked = False
+                       Assert.Equal({"河狸远头盔", "铁甲远头盔"}, Names(f.ES1))
+                       f.CB_skill2.Checked = False
+                       Assert.Empty(Names(f.ES1))
+                       f.CB_equipName.Checked = True
+                       f.T_equipName.Text = "h*"
+                       Assert.Empty(Names(f.ES1))
+                   End Using
+               End Sub)
+    End Sub
 End Class

@@ -73,6 +73,8 @@ Class MessageBoxes
 
     Public ReadOnly Texts As New List(Of String)
     Public Answer As DialogResult
+    ''' <summary>The file that an open or save dialog is answered with.</summary>
+    Public FileName As String
     Private ReadOnly timer As Timer
 
     Sub New(Optional ByVal answer As DialogResult = DialogResult.OK)
@@ -88,6 +90,7 @@ Class MessageBoxes
             Return
         End Try
         For Each f As Form In forms
+            If f.GetType().Name = "DialogForm" AndAlso f.Tag Is Nothing AndAlso f.Visible Then AnswerFileDialog(f)
             If f.GetType().Name <> "MessageBoxForm" OrElse f.Tag IsNot Nothing Then Continue For
             f.Tag = "answered"
             Dim text As String = CStr(f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
@@ -97,6 +100,19 @@ Class MessageBoxes
             Dim result As DialogResult = Answer
             f.BeginInvoke(New MethodInvoker(Sub() f.DialogResult = result))
         Next
+    End Sub
+
+    Private Sub AnswerFileDialog(ByVal f As Form)
+        Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+        Dim dialog As Object = f.GetType().GetField("owner", Flags).GetValue(f)
+        If Not TypeOf dialog Is FileDialog Then Return
+        f.Tag = "answered"
+        Dim box As ComboBox = CType(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(dialog), ComboBox)
+        Dim path As String = FileName
+        f.BeginInvoke(New MethodInvoker(Sub()
+                                            box.Text = path
+                                            GetType(FileDialog).GetMethod("OnClickOpenSaveButton", Flags).Invoke(dialog, {Nothing, EventArgs.Empty})
+                                        End Sub))
     End Sub
 
     Function Has(ByVal part As String) As Boolean
