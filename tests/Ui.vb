@@ -9,23 +9,39 @@ Imports System.Threading
 ''' </summary>
 Module Ui
 
-    ''' <summary>Runs body on a new STA thread, closes the windows it left open and rethrows its failure.</summary>
+    Private ReadOnly work As New Concurrent.BlockingCollection(Of Action)()
+    Private uiThread As Thread
+
+    ''' <summary>
+    ''' Runs body on the one STA thread that all the tests' windows live on (Mono posts the
+    ''' WebClient's events to the first thread that made a control), closes the windows it left
+    ''' open and rethrows its failure.
+    ''' </summary>
     Sub Run(ByVal body As Action)
+        If uiThread Is Nothing Then
+            uiThread = New Thread(Sub()
+                                      For Each item As Action In work.GetConsumingEnumerable()
+                                          item()
+                                      Next
+                                  End Sub) With {.IsBackground = True}
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.Start()
+        End If
         Dim failure As Exception = Nothing
-        Dim worker As New Thread(Sub()
-                                     Try
-                                         body()
-                                     Catch ex As Exception
-                                         failure = ex
-                                     Finally
-                                         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                             f.Dispose()
-                                         Next
-                                     End Try
-                                 End Sub)
-        worker.SetApartmentState(ApartmentState.STA)
-        worker.Start()
-        If Not worker.Join(120000) Then Throw New TimeoutException("the test body did not end")
+        Dim finished As New ManualResetEventSlim()
+        work.Add(Sub()
+                     Try
+                         body()
+                     Catch ex As Exception
+                         failure = ex
+                     Finally
+                         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                             f.Dispose()
+                         Next
+                         finished.Set()
+                     End Try
+                 End Sub)
+        If Not finished.Wait(120000) Then Throw New TimeoutException("the test body did not end")
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
     End Sub
 

@@ -18,7 +18,7 @@ Partial Public Class mt
         '防止程序在启动时显示的界面未刷新完我们直接关闭程序
         Visible = False
         Dim maindir As String = My.Application.Info.DirectoryPath + "\"
-        dlUrl = "http://www.valraria.example/mhotool/"
+        dlUrl = My.Settings.dlUrl
         XmlFileName = "updata_MHOTOOL.xml"
         XmlFileUrl = dlUrl + XmlFileName
         XmlFilePath = maindir + XmlFileName

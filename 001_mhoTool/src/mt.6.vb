@@ -159,6 +159,7 @@ Partial Public Class mt
     Public Sub checkVer2()
         If isNewVer = True Then
             verInto = "[有新版]"
+            setTitle()
             If MsgBox("检测到新版，是否马上关闭装配器进行更新？", MsgBoxStyle.OkCancel, "更新提示") = MsgBoxResult.Ok Then
                 Process.Start(upFilePath, "1")
                 Me.BeginInvoke(New myInvoke(AddressOf closeFOR))

@@ -43,7 +43,7 @@ Public Class Form1
         Me.Text = Application.ProductName & "  V" & Application.ProductVersion & " QQ群：123456789"
         processName = "MHOTOOL"  '需自动更新的程序进程名
         AppPath = My.Application.Info.DirectoryPath & "\"
-        dlUrl = "http://updates.example/mhotool/"
+        dlUrl = My.Settings.dlUrl
         XmlFileName = "updata_MHOTOOL.xml"
         XmlFileUrl = dlUrl & XmlFileName
         XmlFilePath = AppPath & XmlFileName

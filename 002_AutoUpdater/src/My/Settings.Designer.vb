@@ -43,6 +43,14 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://updates.example/mhotool/")> _
+        Public ReadOnly Property dlUrl() As String
+            Get
+                Return CType(Me("dlUrl"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
