@@ -173,6 +173,7 @@ Public Class LookupWindowTests
         Ui.Run(Sub()
                    Using boxes As New MessageBoxes()
                        Dim f As mt = MainWindowTests.Start()
+                       Assert.True(f.自动装配器ToolStripMenuItem.Available)
                        Ui.CallPrivate(f, "自动装配器ToolStripMenuItem_MouseUp", f.自动装配器ToolStripMenuItem, Ui.Mouse(MouseButtons.Right))
                        Dim a As F_auto = mhoTool.My.MyProject.Forms.F_auto
                        Assert.True(a.Visible)

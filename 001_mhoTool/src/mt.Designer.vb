@@ -2562,7 +2562,6 @@ Partial Class mt
         Me.自动装配器ToolStripMenuItem.Name = "自动装配器ToolStripMenuItem"
         Me.自动装配器ToolStripMenuItem.Size = New System.Drawing.Size(124, 21)
         Me.自动装配器ToolStripMenuItem.Text = "自动装配器(开发中)"
-        Me.自动装配器ToolStripMenuItem.Visible = False
         '
         '设置ToolStripMenuItem
         '
