@@ -3,9 +3,11 @@ Option Explicit On
 
 Partial Public Class mhotDataSet
     Inherits Global.System.Data.DataSet
-        Partial Public Class weaponDataTable
+    
+    Partial Public Class weaponDataTable
         Inherits Global.System.Data.TypedTableBase(Of weaponRow)
-                <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
