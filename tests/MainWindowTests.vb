@@ -343,8 +343,11 @@ Public Class MainWindowTests
                    Using boxes As New MessageBoxes()
                        Dim f As mt = Start()
                        BuildSet(f)
+                       Dim missing = Function() boxes.Texts.Where(Function(t) t.Contains("未找到配方文件，请确认文件是否存在。")).Count()
+                       ' The test host's own arguments already reach Load as a file name, so count from here.
+                       Dim before As Integer = missing()
                        f.loadFormura(Path.Combine(Folder, "没有这个配方.mt"))
-                       Assert.Equal(2, boxes.Texts.Where(Function(t) t.Contains("未找到配方文件，请确认文件是否存在。")).Count())
+                       Assert.Equal(before + 1, missing())
                        Assert.Equal("河狸远头盔", f.DGV_equip(1, 0).Value)
                        Assert.Equal("测试配方", f.T_name.Text)
                    End Using
