@@ -135,6 +135,7 @@ Public Class MainWindowTests
 
                        Ui.CallPrivate(f, "DGV_equip_CellMouseClick", f.DGV_equip, Ui.CellMouse(1, 0, MouseButtons.Right))
                        Assert.Equal("", f.DGV_equip(1, 0).Value)
+                       Assert.Equal("", f.DGV_cl(1, 0).Value)
 
                        Ui.CallPrivate(f, "DGV_cl_CellMouseClick", f.DGV_cl, Ui.CellMouse(1, 1))
                        Dim search As F_search = mhoTool.My.MyProject.Forms.F_search
@@ -309,6 +310,27 @@ Public Class MainWindowTests
                        f.T_name.Text = "改过的配方"
                        f.保存ToolStripMenuItem.PerformClick()
                        Assert.Equal("改过的配方", IO.File.ReadAllText(file).Split("|"c)(1))
+                   End Using
+               End Sub)
+        Directory.Delete(dir, True)
+    End Sub
+
+    <Fact>
+    Sub M8_ATalismanValueOverTheSkillsCapIsSavedAndLoadedAtTheCap()
+        Dim dir As String = TempFolder()
+        Dim file As String = Path.Combine(dir, "上限配方.mt")
+        Ui.Run(Sub()
+                   Using boxes As New MessageBoxes()
+                       Dim f As mt = Start()
+                       f.NUD_S1.Value = 10
+                       f.T_stone.Text = "gj"
+                       Ui.CallPrivate(f, "B_S1_MouseUp", f.B_S1, Ui.Mouse(MouseButtons.Left))
+                       boxes.FileName = file
+                       f.另存为ToolStripMenuItem.PerformClick()
+                       f.读取ToolStripMenuItem.PerformClick()
+                       Assert.True(boxes.Has("配方读取完毕。"))
+                       Assert.Equal(7D, f.NUD_S1.Value)
+                       Assert.Equal("7 ", Totals(f)("攻击"))
                    End Using
                End Sub)
         Directory.Delete(dir, True)

@@ -76,6 +76,9 @@ Partial Public Class mt
                     equip(e.RowIndex + 1) = 0
                     getSkillCount()
                 Next i
+                For c = 1 To 6
+                    DGV_cl.Item(c, e.RowIndex).Value = ""
+                Next
             End If
         End If
     End Sub

@@ -47,7 +47,8 @@ Partial Public Class mt
             B_S(stoneID).Text = dr("name")
             stone(stoneID, 1) = sID
             NUD_S(stoneID).Maximum = dr("SMAX")
-            stone(stoneID, 2) = sValue
+            ' A value over the skill's cap is kept at the cap, which is what its box now shows.
+            stone(stoneID, 2) = Math.Min(sValue, NUD_S(stoneID).Maximum)
         Else '否则清除
             B_S(stoneID).Text = ""
             stone(stoneID, 1) = 0

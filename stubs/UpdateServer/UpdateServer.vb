@@ -53,21 +53,32 @@ Public Class ReleaseServer
             Catch ex As ObjectDisposedException
                 Return
             End Try
-            Dim name As String = Uri.UnescapeDataString(context.Request.Url.AbsolutePath.TrimStart("/"c))
-            Dim file As String = Path.Combine(folder, Path.GetFileName(name))
-            Dim body As Byte() = Nothing
-            If name.EndsWith(".xml", StringComparison.OrdinalIgnoreCase) Then
-                body = Encoding.UTF8.GetBytes(VersionFile())
-            ElseIf IO.File.Exists(file) Then
-                body = IO.File.ReadAllBytes(file)
-            Else
-                context.Response.StatusCode = 404
-            End If
-            If body IsNot Nothing Then
-                context.Response.ContentLength64 = body.Length
-                context.Response.OutputStream.Write(body, 0, body.Length)
-            End If
-            context.Response.Close()
+            ' A request that fails (a release file missing, a client that dropped its download) gets
+            ' 500 while nothing is sent yet, else its connection is closed; the next one is served.
+            Try
+                Dim name As String = Uri.UnescapeDataString(context.Request.Url.AbsolutePath.TrimStart("/"c))
+                Dim file As String = Path.Combine(folder, Path.GetFileName(name))
+                Dim body As Byte() = Nothing
+                If name.EndsWith(".xml", StringComparison.OrdinalIgnoreCase) Then
+                    body = Encoding.UTF8.GetBytes(VersionFile())
+                ElseIf IO.File.Exists(file) Then
+                    body = IO.File.ReadAllBytes(file)
+                Else
+                    context.Response.StatusCode = 404
+                End If
+                If body IsNot Nothing Then
+                    context.Response.ContentLength64 = body.Length
+                    context.Response.OutputStream.Write(body, 0, body.Length)
+                End If
+                context.Response.Close()
+            Catch ex As Exception
+                Try
+                    context.Response.StatusCode = 500
+                    context.Response.Close()
+                Catch
+                    context.Response.Abort()
+                End Try
+            End Try
         Loop
     End Sub
 
