@@ -121,6 +121,8 @@ Public Class LookupWindowTests
                        Assert.Equal({"体力珠【1】 "}, Cells(search.DGV1, 3))
                        search.T_materialName.Text = "的"
                        Assert.Equal(6, search.BS_Material.Count)
+                       search.T_materialName.Text = "的%皮"
+                       Assert.Equal(0, search.BS_Material.Count)
                    End Using
                End Sub)
     End Sub
@@ -138,6 +140,8 @@ Public Class LookupWindowTests
                        Assert.Equal({"会心率", "3", "4", "5", "6", "6", "6"}, Enumerable.Range(1, 7).Select(Function(c) CStr(search.DGV2(c, 0).Value)).ToArray())
                        search.T_skill.Text = "耐性"
                        Assert.Equal({"耐火"}, Cells(search.DGV2, 0))
+                       search.T_skill.Text = "h*x"
+                       Assert.Equal(0, search.BS_Skill.Count)
                    End Using
                End Sub)
     End Sub
@@ -189,6 +193,15 @@ Public Class LookupWindowTests
                        Assert.True(boxes.Has("装配结果超过500个"))
                        Assert.Equal(500, a.DGV1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
                        Assert.Equal({"1", "河狸远头盔", "河狸远铠甲", "河狸远腕甲", "河狸远腰甲", "河狸远护腿", "5", "20"}, Enumerable.Range(0, 8).Select(Function(c) CStr(a.DGV1(c, 0).Value)).ToArray())
+                       ' A part with more than 41 matching rows: copies of the first head.
+                       For n As Integer = 1 To 41
+                           Dim copy As DataRow = a.MhotDataSet.equip.NewRow()
+                           copy.ItemArray = a.MhotDataSet.equip(0).ItemArray
+                           copy("id") = 1000 + n
+                           a.MhotDataSet.equip.Rows.Add(copy)
+                       Next
+                       a.B_search.PerformClick()
+                       Assert.Equal(500, a.DGV1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
 
                        ' Without jewels only the pieces' own points count: 攻击+15 needs 野猪 in every part.
                        Want(a, 1, 2)

@@ -82,6 +82,9 @@ Public Class MainWindowTests
         Ui.Run(Sub()
                    Using boxes As New MessageBoxes()
                        Dim f As mt = Start()
+                       ' A typed wildcard is matched as typed.
+                       f.T_s1.Text = "g*j"
+                       Assert.Equal(0, f.SBS1.Count)
                        f.T_s1.Text = "gj"
                        Assert.Equal("攻击", f.CB_S1.Text)
                        PickSkill(f, 1, 1)
@@ -97,6 +100,8 @@ Public Class MainWindowTests
                        f.T_equipName.Text = "tj"
                        f.CB_equipName.Checked = True
                        Assert.Equal({"铁甲远腕甲"}, Names(f.ES3))
+                       f.T_equipName.Text = "t%j"
+                       Assert.Empty(Names(f.ES3))
                        boxes.Answer = DialogResult.No
                        f.CB_equipName.Checked = False
                        f.RB_jc.Checked = True
@@ -180,6 +185,8 @@ Public Class MainWindowTests
                        Dim f As mt = Start()
                        PickSkill(f, 1, 1)
                        PickPiece(f, 1, 0)
+                       f.T_ball.Text = "g*jz"
+                       Assert.Equal(0, f.BBS1.Count)
                        f.T_ball.Text = "gjz"
                        Assert.Equal(2, f.BBS1.Count)
                        f.CB_ball.SelectedValue = CShort(2)
@@ -214,6 +221,8 @@ Public Class MainWindowTests
         Ui.Run(Sub()
                    Using boxes As New MessageBoxes()
                        Dim f As mt = Start()
+                       f.T_stone.Text = "h*x"
+                       Assert.Equal(0, f.SBS5.Count)
                        f.T_stone.Text = "hx"
                        Assert.Equal("会心", f.CB_stone.Text)
                        Assert.Equal("上限 6", f.L_stoneMAX.Text)
@@ -238,6 +247,8 @@ Public Class MainWindowTests
         Ui.Run(Sub()
                    Using boxes As New MessageBoxes()
                        Dim f As mt = Start()
+                       f.T_weapon.Text = "p*s"
+                       Assert.Equal(0, f.BS_Weapon.Count)
                        f.T_weapon.Text = "ps"
                        Assert.True(f.LB_weapon.Visible)
                        Assert.Equal(2, f.BS_Weapon.Count)

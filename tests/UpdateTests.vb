@@ -26,11 +26,11 @@ Public Class UpdateTests
                    End Sub)
         End Using
         ' The test host has the built updater loaded: it is moved aside, not written over, and an
-        ' older updater of the recording kind stands beside the exe instead.
+        ' older updater of the recording kind stands beside the exe instead; 1.10 is newer than 1.9.
         File.Move(updater, updater & ".built")
-        Release.Recorder(Folder, "MHOTOOL_Updater", "1.0.0.0")
+        Release.Recorder(Folder, "MHOTOOL_Updater", "1.9.0.0")
         Try
-            Using release As New Release("1.1.0.0", "1.1.0.0")
+            Using release As New Release("1.1.0.0", "1.10.0.0")
                 Ui.Run(Sub()
                            Using boxes As New MessageBoxes(DialogResult.OK)
                                Dim f As mt = MainWindowTests.Start()
@@ -110,18 +110,27 @@ Public Class UpdateTests
     <Fact>
     Sub U1_ANewerVersionShowsWhatIsNewAndWithAnArgumentUpdatesAtOnce()
         File.Delete(Path.Combine(Started, "mtUnzip.log"))
-        Using release As New Release("1.1.0.0", Nothing)
-            Ui.Run(Sub()
-                       Using boxes As New MessageBoxes()
-                           Dim u As AutoUpdater.Form1 = StartUpdater()
-                           ' The test host has arguments of its own, so the download starts at once.
-                           Assert.True(Ui.WaitFor(Function() u.IsDisposed OrElse Not u.Visible))
-                           Assert.Contains("检测到有新的版本：1.1.0.0。", u.TB_info.Text)
-                           Assert.Contains("修正了配方读取", u.TB_info.Text)
-                           Assert.True(Ui.WaitFor(Function() File.Exists(Path.Combine(Started, "mtUnzip.log"))))
-                           Assert.Empty(boxes.Texts)
-                       End Using
-                   End Sub)
+        Using release As New Release("1.10.0.0", Nothing)
+            ' The main program beside the updater is 1.9.0.0 here, older than the server's 1.10.0.0.
+            Dim main As String = Path.Combine(Folder, "MHOTOOL.exe")
+            File.Move(main, main & ".built")
+            Release.Recorder(Folder, "MHOTOOL", "1.9.0.0")
+            Try
+                Ui.Run(Sub()
+                           Using boxes As New MessageBoxes()
+                               Dim u As AutoUpdater.Form1 = StartUpdater()
+                               ' The test host has arguments of its own, so the download starts at once.
+                               Assert.True(Ui.WaitFor(Function() u.IsDisposed OrElse Not u.Visible))
+                               Assert.Contains("检测到有新的版本：1.10.0.0。", u.TB_info.Text)
+                               Assert.Contains("修正了配方读取", u.TB_info.Text)
+                               Assert.True(Ui.WaitFor(Function() File.Exists(Path.Combine(Started, "mtUnzip.log"))))
+                               Assert.Empty(boxes.Texts)
+                           End Using
+                       End Sub)
+            Finally
+                File.Delete(main)
+                File.Move(main & ".built", main)
+            End Try
         End Using
     End Sub
 

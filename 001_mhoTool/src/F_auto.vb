@@ -66,7 +66,7 @@ Public Class F_auto
     ''' Escapes text for a DataColumn LIKE pattern so typed wildcards and quotes match literally.
     ''' For example, "a*b" becomes "a[*]b" and "it's" becomes "it''s".
     ''' </summary>
-    Private Function LikeText(ByVal text As String) As String
+    Friend Shared Function LikeText(ByVal text As String) As String
         Dim sb As New System.Text.StringBuilder()
         For Each c As Char In text
             Select Case c
@@ -161,9 +161,8 @@ Public Class F_auto
         DRWS(4) = Me.MhotDataSet.equip.Select(filter + " and part='腰'")
         DRWS(5) = Me.MhotDataSet.equip.Select(filter + " and part='腿'")
 
-        ' Each part may return at most 41 rows, with j from 0 to 40. More rows would go past the
-        ' array bound.
-        Dim sKillArray(5, 40, 6) As Long ' i部位 第j个 第k份发動技能
+        ' j runs to the row count of the part with the most rows.
+        Dim sKillArray(5, DRWS.Skip(1).Max(Function(rows) rows.Count) - 1, 6) As Long ' i部位 第j个 第k份发動技能
         For i As Integer = 1 To 5
             For j As Integer = 0 To DRWS(i).Count - 1 Step 1
                 For k As Long = 1 To iSK

@@ -36,7 +36,7 @@ Public Class F_search
             ' name. Only rows with e=1 are shown.
             BS_Material.Filter = "e=1 and monster like '%|" & CB_monsterName.Text & "|%'"
         ElseIf Not T_materialName.Text = "" And InStrRev(T_materialName.Text, "*") < 1 Then
-            Dim materialText As String = Replace(T_materialName.Text, "'", "''")
+            Dim materialText As String = F_auto.LikeText(T_materialName.Text)
             BS_Material.Filter = "e=1 and (py like '%" & materialText & "%' or name like '%" & materialText & "%')"
         End If
 
@@ -53,7 +53,7 @@ Public Class F_search
     End Sub
 
     Private Sub T_skill_TextChanged(sender As Object, e As EventArgs) Handles T_skill.TextChanged
-        Dim skillText As String = Replace(T_skill.Text, "'", "''")
+        Dim skillText As String = F_auto.LikeText(T_skill.Text)
         BS_Skill.Filter = "name like '%" & skillText & "%' or py like '%" & skillText & "%' or fullname like '%" & skillText & "%'"
     End Sub
 

@@ -7,7 +7,7 @@ Partial Public Class Form1
         holeNum = eData.Row("hole")
         If CB_skill1.Checked Then
             'take skill1
-            For i = 1 To 4
+            For i = 1 To 5
                 If eData.Row("s" & i).ToString = LB_s1.Text Then
                     s1Point = eData.Row("n" & i)
                     Exit For
@@ -22,7 +22,7 @@ Partial Public Class Form1
 
         If CB_skill2.Checked Then
             'take skill2
-            For j = 1 To 4
+            For j = 1 To 5
                 If eData.Row("s" & j).ToString = LB_s2.Text Then
                     SPF1 = eData.Row("n" & j)
                     Exit For
@@ -35,7 +35,7 @@ Partial Public Class Form1
         End If
         If CB_skill3.Checked Then
             'take skill3
-            For k = 1 To 4
+            For k = 1 To 5
                 If eData.Row("s" & k).ToString = LB_s3.Text Then
                     SPF2 = eData.Row("n" & k)
                     Exit For

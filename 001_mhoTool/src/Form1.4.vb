@@ -205,15 +205,18 @@ Partial Public Class Form1
                 ' The string converts implicitly to Int64, so a non-numeric field throws and is
                 ' reported by the Catch.
                 equip(i) = AA(4 + i)
-                ' equip values are 1-based positions in ES0, so equip(i)=3 reads ES0.Item(2).
-                DGV_equip.Item(0, i - 1).Value = ES0.Item(equip(i) - 1).row("dis") & "-" & ES0.Item(equip(i) - 1).row("part")
-                DGV_equip.Item(1, i - 1).Value = ES0.Item(equip(i) - 1).row("name")
-                For j = 1 To 5
-                    ' Row columns 5-9 are paired with columns 10-14. For j=1 the grid column 2
-                    ' shows columns 5 and 10.
-                    DGV_equip.Item(j + 1, i - 1).Value = ES0.Item(equip(i) - 1).row(j + 4) & " " & ES0.Item(equip(i) - 1).row(j + 9)
-                Next
-                DGV_equip.Item(7, i - 1).Value = ES0.Item(equip(i) - 1).row("hole")
+                ' equip values are 1-based positions in ES0, so equip(i)=3 reads ES0.Item(2); 0 marks
+                ' an empty slot.
+                If equip(i) > 0 Then
+                    DGV_equip.Item(0, i - 1).Value = ES0.Item(equip(i) - 1).row("dis") & "-" & ES0.Item(equip(i) - 1).row("part")
+                    DGV_equip.Item(1, i - 1).Value = ES0.Item(equip(i) - 1).row("name")
+                    For j = 1 To 5
+                        ' Row columns 5-9 are paired with columns 10-14. For j=1 the grid column 2
+                        ' shows columns 5 and 10.
+                        DGV_equip.Item(j + 1, i - 1).Value = ES0.Item(equip(i) - 1).row(j + 4) & " " & ES0.Item(equip(i) - 1).row(j + 9)
+                    Next
+                    DGV_equip.Item(7, i - 1).Value = ES0.Item(equip(i) - 1).row("hole")
+                End If
 
                 ' For i=1 the ball fields are AA(10) and AA(11), and for i=5 they are AA(18) and
                 ' AA(19).
@@ -247,6 +250,7 @@ Partial Public Class Form1
             MsgBox("配方读取完毕。", , "提醒")
 
         Catch ex As Exception
+            start = True
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -273,8 +277,8 @@ Partial Public Class Form1
             nb(i).Value = 1
         Next
         For i = 1 To 2
-            stone(i, 1) = 1
-            stone(i, 2) = 2
+            stone(i, 1) = 0
+            stone(i, 2) = 1
         Next
         B_S1.Text = ""
         B_S2.Text = ""

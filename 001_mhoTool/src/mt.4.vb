@@ -94,9 +94,9 @@ Partial Public Class mt
         Else
             If CB_equipName.Checked = True Then
                 ' A '*' is a wildcard in the filter, so such text takes the no-match branch.
-                ' Doubling quotes keeps the text inside the literal.
+                ' LikeText keeps the text inside the literal.
                 If T_equipName.Text <> "" And InStrRev(T_equipName.Text, "*") < 1 Then
-                    wherecodeAll = wherecodeAll & " and py like '%" & T_equipName.Text.Replace("'", "''") & "%'"
+                    wherecodeAll = wherecodeAll & " and py like '%" & F_auto.LikeText(T_equipName.Text) & "%'"
                 Else
                     ' With no wildcards this matches only an SNO equal to this text, which leaves
                     ' the lists empty.

@@ -125,9 +125,9 @@ Partial Public Class mt
     '魔石搜索
     Private Sub T_stone_TextChanged(sender As Object, e As System.EventArgs) Handles T_stone.TextChanged
         If T_stone.Text <> "" Then
-            ' Doubling single quotes keeps the typed text inside the quoted literal of the filter
-            ' expression.
-            SBS5.Filter = "py like '%" & T_stone.Text.Replace("'", "''") & "%'"
+            ' LikeText doubles single quotes and brackets wildcards, so the typed text stays inside
+            ' the quoted literal of the filter expression and matches as typed.
+            SBS5.Filter = "py like '%" & F_auto.LikeText(T_stone.Text) & "%'"
         Else
             SBS5.Filter = ""
         End If
@@ -136,7 +136,7 @@ Partial Public Class mt
     Private Sub T_ball_TextChanged(sender As Object, e As System.EventArgs) Handles T_ball.TextChanged
         If T_ball.Text <> "" Then
             ' "e=1" stays in every ball filter, also when the search box is empty.
-            BBS1.Filter = "e=1 and py like '%" & T_ball.Text.Replace("'", "''") & "%'"
+            BBS1.Filter = "e=1 and py like '%" & F_auto.LikeText(T_ball.Text) & "%'"
         Else
             BBS1.Filter = "e=1"
         End If
@@ -144,7 +144,7 @@ Partial Public Class mt
     '玩家技能选择1搜索
     Private Sub T_s1_TextChanged(sender As Object, e As System.EventArgs) Handles T_s1.TextChanged
         If T_s1.Text <> "" Then
-            SBS1.Filter = "py like '%" & T_s1.Text.Replace("'", "''") & "%'"
+            SBS1.Filter = "py like '%" & F_auto.LikeText(T_s1.Text) & "%'"
         Else
             SBS1.Filter = ""
         End If
@@ -152,7 +152,7 @@ Partial Public Class mt
     '玩家技能选择2搜索
     Private Sub T_s2_TextChanged(sender As Object, e As System.EventArgs) Handles T_s2.TextChanged
         If T_s2.Text <> "" Then
-            SBS2.Filter = "py like '%" & T_s2.Text.Replace("'", "''") & "%'"
+            SBS2.Filter = "py like '%" & F_auto.LikeText(T_s2.Text) & "%'"
         Else
             SBS2.Filter = ""
         End If
@@ -160,7 +160,7 @@ Partial Public Class mt
     '玩家技能选择3搜索
     Private Sub T_s3_TextChanged(sender As Object, e As System.EventArgs) Handles T_s3.TextChanged
         If T_s3.Text <> "" Then
-            SBS3.Filter = "py like '%" & T_s3.Text.Replace("'", "''") & "%'"
+            SBS3.Filter = "py like '%" & F_auto.LikeText(T_s3.Text) & "%'"
         Else
             SBS3.Filter = ""
         End If
@@ -168,7 +168,7 @@ Partial Public Class mt
     '玩家技能选择4搜索
     Private Sub T_s4_TextChanged(sender As Object, e As System.EventArgs) Handles T_s4.TextChanged
         If T_s4.Text <> "" Then
-            SBS4.Filter = "py like '%" & T_s4.Text.Replace("'", "''") & "%'"
+            SBS4.Filter = "py like '%" & F_auto.LikeText(T_s4.Text) & "%'"
         Else
             SBS4.Filter = ""
         End If

@@ -139,11 +139,11 @@ Partial Public Class mt
             End If
 
             ''如果有新版
-            If verNew > Application.ProductVersion Then
+            If Version.Parse(verNew) > Version.Parse(Application.ProductVersion) Then
                 isNewVer = True
             End If
             ''如果下载的升级文件有新版
-            If verUpFile < upFileVerNew Then
+            If Version.Parse(verUpFile) < Version.Parse(upFileVerNew) Then
                 ''下载软件
                 downloadFile(upFileUrl, upFilePath)
                 Exit Sub
@@ -151,6 +151,8 @@ Partial Public Class mt
             '标题后面显示
             checkVer2()
         Catch ex As Exception
+            verInto = "[离线]"
+            setTitle()
         End Try
     End Sub
 
@@ -227,7 +229,7 @@ Partial Public Class mt
     End Sub
 
     Private Sub T_weapon_TextChanged(sender As Object, e As System.EventArgs) Handles T_weapon.TextChanged
-        Dim filterText As String = T_weapon.Text.Replace("'", "''")
+        Dim filterText As String = F_auto.LikeText(T_weapon.Text)
         BS_Weapon.Filter = "name like '" & filterText & "%' or PY like '" & filterText & "%'"
         LB_weapon.Visible = True
     End Sub
@@ -247,8 +249,10 @@ Partial Public Class mt
             With Registry.ClassesRoot
                 regkey = .CreateSubKey(".mt")
                 regkey.SetValue("", "mhotool")
+                regkey.Close()
                 filekey = .CreateSubKey("mhotool\shell\open\command")
                 filekey.SetValue("", exepath)
+                filekey.Close()
             End With
             MsgBox("关联成功。", MsgBoxStyle.OkOnly, "提示")
         Catch ex As Exception

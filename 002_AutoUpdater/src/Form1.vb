@@ -69,6 +69,7 @@ Public Class Form1
         If Not FileTrue(XmlFilePath) Then
             MsgBox("未找到更新配置文件，请重试。")
             Application.Exit()
+            Exit Sub
         End If
 
         Try
@@ -85,7 +86,7 @@ Public Class Form1
             End Try
             File.Delete(XmlFilePath)  '无论失败成功，都会删除文件
 
-            If verNew <= verNow Then
+            If Version.Parse(verNew) <= Version.Parse(verNow) Then
                 Dim cs As MsgBoxResult
                 cs = MsgBox("当前版本'" & verNow & "'已经是最新版,无需更新。请点确认启动程序，或点取消返回。", MsgBoxStyle.OkCancel)
                 If cs = MsgBoxResult.Ok Then

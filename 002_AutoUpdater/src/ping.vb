@@ -63,11 +63,12 @@ Module ping
             s = webRequest.GetResponse().GetResponseStream()
             Dim sr As System.IO.StreamReader = New System.IO.StreamReader(s, System.Text.Encoding.Default)
             Dim all As String = sr.ReadToEnd()
+            sr.Close()
             ' If the response has no "[", IndexOf gives -1, so loadStr is 0 and the slice starts
-            ' at the first character. If fewer than 15 characters follow the start, Substring
-            ' throws and the Catch returns the fallback text.
+            ' at the first character. The slice ends at the next "]"; with none, Substring throws
+            ' and the Catch returns the fallback text.
             loadStr = all.IndexOf("[") + 1
-            newPageStr = all.Substring(loadStr, 15)
+            newPageStr = all.Substring(loadStr, all.IndexOf("]", loadStr) - loadStr)
             ipAddress = newPageStr.Replace("]", "").Replace(" ", "")
             Return ipAddress
         Catch ex As Exception
@@ -86,7 +87,7 @@ Module ping
             System.Net.NetworkInformation.IPGlobalProperties.GetIPGlobalProperties()
         Dim adapters As System.Net.NetworkInformation.NetworkInterface() = _
             System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()
-        l01.Items.Add("网卡信息 for {0}.{1}     " + properties.HostName + properties.DomainName)
+        l01.Items.Add(String.Format("网卡信息 for {0}.{1}", properties.HostName, properties.DomainName))
 
         For Each adapter As System.Net.NetworkInformation.NetworkInterface In adapters
             Dim PNap As System.Net.NetworkInformation.IPInterfaceProperties = adapter.GetIPProperties
@@ -94,16 +95,16 @@ Module ping
 
             l01.Items.Add(adapter.Description)
             l01.Items.Add(String.Empty.PadLeft(adapter.Description.Length, "="c))
-            l01.Items.Add("  接口类型 ................................ : {0}" + CType(adapter.NetworkInterfaceType, String))
-            l01.Items.Add("  MAC地址......... ........................ : {0}" + adapter.GetPhysicalAddress().ToString())
-            l01.Items.Add("  Is receive only.......................... : {0}" + CType(adapter.IsReceiveOnly, String))
-            l01.Items.Add("  Multicast................................ : {0}" + CType(adapter.SupportsMulticast, String))
-            l01.Items.Add("  DNS suffix ............................... :{0}" + PNap.DnsSuffix)
-            l01.Items.Add("  DNS enabled ............................. : {0}" + CType(PNap.IsDnsEnabled, String))
-            l01.Items.Add("  Dynamically configured DNS .............. : {0}" + CType(PNap.IsDynamicDnsEnabled, String))
+            l01.Items.Add(String.Format("  接口类型 ................................ : {0}", adapter.NetworkInterfaceType))
+            l01.Items.Add(String.Format("  MAC地址......... ........................ : {0}", adapter.GetPhysicalAddress().ToString()))
+            l01.Items.Add(String.Format("  Is receive only.......................... : {0}", CType(adapter.IsReceiveOnly, String)))
+            l01.Items.Add(String.Format("  Multicast................................ : {0}", CType(adapter.SupportsMulticast, String)))
+            l01.Items.Add(String.Format("  DNS suffix ............................... :{0}", PNap.DnsSuffix))
+            l01.Items.Add(String.Format("  DNS enabled ............................. : {0}", CType(PNap.IsDnsEnabled, String)))
+            l01.Items.Add(String.Format("  Dynamically configured DNS .............. : {0}", CType(PNap.IsDynamicDnsEnabled, String)))
             ' Speed is reported in bits per second.
-            l01.Items.Add("  网卡速度 .................................: {0}" + CType(adapter.Speed, String))
-            l01.Items.Add("  Output queue length ......................: {0}" + CType(Padapter.OutputQueueLength, String))
+            l01.Items.Add(String.Format("  网卡速度 .................................: {0}", CType(adapter.Speed, String)))
+            l01.Items.Add(String.Format("  Output queue length ......................: {0}", CType(Padapter.OutputQueueLength, String)))
         Next
     End Sub
 End Module
