@@ -52,7 +52,7 @@ Public Class Form1
         exeFilePath = AppPath & exeFileName
 
         unzipFileName = "mtUnzip.exe"
-        unzipFilePath = AppPath & "mtUnzip.exe"
+        unzipFilePath = AppPath & unzipFileName
 
         verNow = "1.0.0.0"  '获取当前版本号
         If FileTrue(exeFilePath) Then
@@ -224,7 +224,7 @@ Public Class Form1
     Function FileToMD5(ByVal Path As String) As String '判断文件md5
         Dim fs As New FileStream(Path, FileMode.Open, FileAccess.Read)
         Dim md5 As New MD5CryptoServiceProvider
-        Dim result As [Byte]() = md5.ComputeHash(fs)
+        Dim result As Byte() = md5.ComputeHash(fs)
         fs.Close()
         Dim MD5_str As String = ""
         For i As Integer = 0 To result.Length - 1

@@ -80,31 +80,31 @@ Module ping
     End Function
 
 
-    Sub getTCPIP_info(ByVal l01 As ListView)
+    Sub getTCPIP_info(ByVal listView As ListView)
         ' Clearing first keeps repeated calls from appending a second copy of the list.
-        l01.Items.Clear()
+        listView.Items.Clear()
         Dim properties As System.Net.NetworkInformation.IPGlobalProperties = _
             System.Net.NetworkInformation.IPGlobalProperties.GetIPGlobalProperties()
         Dim adapters As System.Net.NetworkInformation.NetworkInterface() = _
             System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()
-        l01.Items.Add(String.Format("网卡信息 for {0}.{1}", properties.HostName, properties.DomainName))
+        listView.Items.Add(String.Format("网卡信息 for {0}.{1}", properties.HostName, properties.DomainName))
 
         For Each adapter As System.Net.NetworkInformation.NetworkInterface In adapters
-            Dim PNap As System.Net.NetworkInformation.IPInterfaceProperties = adapter.GetIPProperties
-            Dim Padapter As System.Net.NetworkInformation.IPv4InterfaceStatistics = adapter.GetIPv4Statistics
+            Dim ipProperties As System.Net.NetworkInformation.IPInterfaceProperties = adapter.GetIPProperties
+            Dim ipv4Statistics As System.Net.NetworkInformation.IPv4InterfaceStatistics = adapter.GetIPv4Statistics
 
-            l01.Items.Add(adapter.Description)
-            l01.Items.Add(String.Empty.PadLeft(adapter.Description.Length, "="c))
-            l01.Items.Add(String.Format("  接口类型 ................................ : {0}", adapter.NetworkInterfaceType))
-            l01.Items.Add(String.Format("  MAC地址......... ........................ : {0}", adapter.GetPhysicalAddress().ToString()))
-            l01.Items.Add(String.Format("  Is receive only.......................... : {0}", CType(adapter.IsReceiveOnly, String)))
-            l01.Items.Add(String.Format("  Multicast................................ : {0}", CType(adapter.SupportsMulticast, String)))
-            l01.Items.Add(String.Format("  DNS suffix ............................... :{0}", PNap.DnsSuffix))
-            l01.Items.Add(String.Format("  DNS enabled ............................. : {0}", CType(PNap.IsDnsEnabled, String)))
-            l01.Items.Add(String.Format("  Dynamically configured DNS .............. : {0}", CType(PNap.IsDynamicDnsEnabled, String)))
+            listView.Items.Add(adapter.Description)
+            listView.Items.Add(String.Empty.PadLeft(adapter.Description.Length, "="c))
+            listView.Items.Add(String.Format("  接口类型 ................................ : {0}", adapter.NetworkInterfaceType))
+            listView.Items.Add(String.Format("  MAC地址......... ........................ : {0}", adapter.GetPhysicalAddress().ToString()))
+            listView.Items.Add(String.Format("  Is receive only.......................... : {0}", adapter.IsReceiveOnly))
+            listView.Items.Add(String.Format("  Multicast................................ : {0}", adapter.SupportsMulticast))
+            listView.Items.Add(String.Format("  DNS suffix ............................... :{0}", ipProperties.DnsSuffix))
+            listView.Items.Add(String.Format("  DNS enabled ............................. : {0}", ipProperties.IsDnsEnabled))
+            listView.Items.Add(String.Format("  Dynamically configured DNS .............. : {0}", ipProperties.IsDynamicDnsEnabled))
             ' Speed is reported in bits per second.
-            l01.Items.Add(String.Format("  网卡速度 .................................: {0}", CType(adapter.Speed, String)))
-            l01.Items.Add(String.Format("  Output queue length ......................: {0}", CType(Padapter.OutputQueueLength, String)))
+            listView.Items.Add(String.Format("  网卡速度 .................................: {0}", adapter.Speed))
+            listView.Items.Add(String.Format("  Output queue length ......................: {0}", ipv4Statistics.OutputQueueLength))
         Next
     End Sub
 End Module
