@@ -199,16 +199,16 @@ Public Class MainWindowTests
                        Assert.True(search.Visible)
                        Assert.Equal("河狸兽的皮", search.T_materialName.Text)
 
-                       Ui.CallPrivate(f, "Button1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Left))
+                       Ui.CallPrivate(f, "B_b1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Left))
                        Assert.Equal("攻击珠【2】", f.B_b1.Text)
                        Assert.Equal("技能珠(2/1)", f.GB_ball.Text)
                        Assert.Equal(Color.Red, f.GB_ball.ForeColor)
                        Assert.Equal("5 ", Totals(f)("攻击").Split(" "c)(0) & " ")
 
                        f.CB_ball.SelectedValue = CShort(1)
-                       Ui.CallPrivate(f, "Button1_MouseUp", f.B_b2, Ui.Mouse(MouseButtons.Left))
+                       Ui.CallPrivate(f, "B_b1_MouseUp", f.B_b2, Ui.Mouse(MouseButtons.Left))
                        f.NUD_b2.Value = 2
-                       Ui.CallPrivate(f, "Button1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Right))
+                       Ui.CallPrivate(f, "B_b1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Right))
                        Assert.Equal("", f.B_b1.Text)
                        Assert.Equal("技能珠(2/1)", f.GB_ball.Text)
                        Assert.Equal("4 ", Totals(f)("攻击").Split(" "c)(0) & " ")
@@ -273,10 +273,10 @@ Public Class MainWindowTests
         PickPiece(f, 1, 0)
         PickPiece(f, 2, 2)
         f.CB_ball.SelectedValue = CShort(1)
-        Ui.CallPrivate(f, "Button1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Left))
+        Ui.CallPrivate(f, "B_b1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Left))
         f.NUD_b1.Value = 2
         f.CB_ball.SelectedValue = CShort(5)
-        Ui.CallPrivate(f, "Button1_MouseUp", f.B_b6, Ui.Mouse(MouseButtons.Left))
+        Ui.CallPrivate(f, "B_b1_MouseUp", f.B_b6, Ui.Mouse(MouseButtons.Left))
         f.T_stone.Text = "gj"
         Ui.CallPrivate(f, "B_S1_MouseUp", f.B_S1, Ui.Mouse(MouseButtons.Left))
         f.NUD_S1.Value = 3
@@ -379,7 +379,7 @@ Public Class MainWindowTests
                        Dim missing = Function() boxes.Texts.Where(Function(t) t.Contains("未找到配方文件，请确认文件是否存在。")).Count()
                        ' The test host's own arguments already reach Load as a file name, so count from here.
                        Dim before As Integer = missing()
-                       f.loadFormura(Path.Combine(Folder, "没有这个配方.mt"))
+                       f.loadFormula(Path.Combine(Folder, "没有这个配方.mt"))
                        Assert.Equal(before + 1, missing())
                        Assert.Equal("河狸远头盔", f.DGV_equip(1, 0).Value)
                        Assert.Equal("测试配方", f.T_name.Text)
@@ -404,7 +404,7 @@ Public Class MainWindowTests
 
                        Dim older As String = Path.Combine(dir, "旧配方.mt")
                        IO.File.WriteAllText(older, String.Join("|", fields.Take(24)))
-                       f.loadFormura(older)
+                       f.loadFormula(older)
                        Assert.Equal("攻击珠【1】", f.B_b1.Text)
                        Assert.Equal("", f.B_b6.Text)
                        Assert.Equal("攻击", f.B_S1.Text)
@@ -501,13 +501,13 @@ Public Class MainWindowTests
                        PickPiece(f, 2, 0)
                        ' Pieces with two slots and one slot: room for three, but no level-3 slot.
                        f.CB_ball.SelectedValue = CShort(4)
-                       Ui.CallPrivate(f, "Button1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Left))
+                       Ui.CallPrivate(f, "B_b1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Left))
                        Assert.False(f.checkBall())
                        Assert.Equal(Color.Red, f.GB_ball.ForeColor)
                        f.CB_ball.SelectedValue = CShort(2)
-                       Ui.CallPrivate(f, "Button1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Left))
+                       Ui.CallPrivate(f, "B_b1_MouseUp", f.B_b1, Ui.Mouse(MouseButtons.Left))
                        f.CB_ball.SelectedValue = CShort(1)
-                       Ui.CallPrivate(f, "Button1_MouseUp", f.B_b2, Ui.Mouse(MouseButtons.Left))
+                       Ui.CallPrivate(f, "B_b1_MouseUp", f.B_b2, Ui.Mouse(MouseButtons.Left))
                        Assert.True(f.checkBall())
                        Assert.Equal(Color.Black, f.GB_ball.ForeColor)
                        f.NUD_b2.Value = 2

@@ -250,13 +250,13 @@ Public Class F_auto
                             End If
                             ' This is checked after every combination, so the GoTo leaves all five
                             ' loops once 500 rows exist. The grid is shown again below.
-                            If counter >= 500 Then GoTo xxx
+                            If counter >= 500 Then GoTo showResult
                         Next A5
                     Next A4
                 Next A3
             Next A2
         Next A1
-xxx:
+showResult:
         PB1.Visible = False
         DGV1.Visible = True
         If counter >= 500 Then

@@ -1,7 +1,7 @@
 Public Class F_search
     Private rzMark() As String
 
-    Private Sub F_monster_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub F_search_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BallTableAdapter.Fill(MhotDataSet.ball)
         Weak2TableAdapter.Fill(MhotDataSet.weak2)
         WeakTableAdapter.Fill(MhotDataSet.weak)

@@ -72,7 +72,7 @@ Partial Public Class Form1
 
         fTitle = Application.ProductName + " V" + Application.ProductVersion + "　Design：Author　QQ群：100000000"
 
-        CreateDirtory(forlumaPath)
+        CreateDirectory(formulaPath)
 
         Me.Text = fTitle
         setTitle()
@@ -82,7 +82,7 @@ Partial Public Class Form1
     ''' Shows the current item of slot a (1 to 5) in grid row a - 1 and stores its id. If the slot's
     ''' source is empty, nothing changes and the row keeps its old values.
     ''' </summary>
-    Public Sub changeEquit(ByVal a As Int16)
+    Public Sub changeEquip(ByVal a As Int16)
         ' t is an Object, so row is looked up at run time rather than checked when compiling.
         Dim t As Object = ES(a).Current
         If (ES(a).Count > 0) Then

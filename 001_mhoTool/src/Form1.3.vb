@@ -292,7 +292,7 @@ Partial Public Class Form1
         getSkillCount()
     End Sub
 
-    Private Sub Button1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles B_b1.MouseUp, B_b2.MouseUp, B_b3.MouseUp, B_b4.MouseUp, B_b5.MouseUp
+    Private Sub B_b1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles B_b1.MouseUp, B_b2.MouseUp, B_b3.MouseUp, B_b4.MouseUp, B_b5.MouseUp
         If (e.Button = Windows.Forms.MouseButtons.Left) Then
             ' Tag holds the slot number 1 to 5 that indexes bb, nb and ball.
             changeBall(sender.Tag)

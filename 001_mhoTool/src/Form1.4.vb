@@ -91,20 +91,20 @@ Partial Public Class Form1
 
     Private Sub 读取ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 读取ToolStripMenuItem.Click
         Dim openFileDialog As New OpenFileDialog
-        openFileDialog.InitialDirectory = forlumaPath
+        openFileDialog.InitialDirectory = formulaPath
         openFileDialog.Filter = "配方|*.mt"
         openFileDialog.RestoreDirectory = True
         If openFileDialog.ShowDialog() = DialogResult.OK Then
-            loadFormura(openFileDialog.FileName)
+            loadFormula(openFileDialog.FileName)
         End If
     End Sub
 
     Private Sub 保存ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 保存ToolStripMenuItem.Click
-        saveForluma()
+        saveFormula()
     End Sub
 
     Private Sub 另存为ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 另存为ToolStripMenuItem.Click
-        saveForlumaAs()
+        saveFormulaAs()
     End Sub
 
     Private Sub 退出ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 退出ToolStripMenuItem.Click
@@ -116,9 +116,9 @@ Partial Public Class Form1
     ''' With no current file this falls through to Save As, so the first save always asks for a
     ''' path.
     ''' </summary>
-    Sub saveForluma()
+    Sub saveFormula()
         If saveFileName = "" Then
-            saveForlumaAs()
+            saveFormulaAs()
             Exit Sub
         End If
         Try
@@ -129,9 +129,9 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Sub saveForlumaAs()
+    Sub saveFormulaAs()
         Dim saveFileDialog As New SaveFileDialog
-        saveFileDialog.InitialDirectory = forlumaPath
+        saveFileDialog.InitialDirectory = formulaPath
         saveFileDialog.Filter = "配方|*.mt"
         saveFileDialog.Title = "另存配方"
         saveFileDialog.FileName = "MHO配方-" & T_name.Text
@@ -162,7 +162,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Field order must match loadFormura. The header is index 0, text fields are 1-4, equip is
+    ''' Field order must match loadFormula. The header is index 0, text fields are 1-4, equip is
     ''' 5-9, balls are 10-19 and stones are 20-23, which makes 24 fields. A "|" typed into a text
     ''' field shifts every later index.
     ''' </summary>
@@ -182,7 +182,7 @@ Partial Public Class Form1
         Return str
     End Function
 
-    Sub loadFormura(fileName As String)
+    Sub loadFormula(fileName As String)
         Dim sr As StreamReader = Nothing
         If My.Computer.FileSystem.FileExists(fileName) = False Then
             MsgBox("未找到配方文件，请确认文件是否存在。", , "读取文件错误")
@@ -311,7 +311,7 @@ Partial Public Class Form1
         ' or below are ignored.
         If sender.SelectedValue > 0 Then
             equip(sender.Tag) = sender.SelectedValue
-            changeEquit(sender.Tag)
+            changeEquip(sender.Tag)
         End If
     End Sub
 
@@ -319,7 +319,7 @@ Partial Public Class Form1
         If e.Button = System.Windows.Forms.MouseButtons.Right Then
             If sender.SelectedValue > 0 Then
                 equip(sender.Tag) = sender.SelectedValue
-                changeEquit(sender.Tag)
+                changeEquip(sender.Tag)
             End If
         End If
     End Sub
@@ -329,7 +329,7 @@ Partial Public Class Form1
     ''' "C:\a\b\f.mt" creates "C:\", "C:\a\" and "C:\a\b\". Nothing is created when the file already
     ''' exists.
     ''' </summary>
-    Sub CreateDirtory(path As String)
+    Sub CreateDirectory(path As String)
         If (System.IO.File.Exists(path) = False) Then
             Dim paths() As String = path.Split("\")
             Dim tPath As String = String.Empty

@@ -101,7 +101,7 @@ Partial Public Class Form1
     ''' file name can be appended directly. A program run from C:\Tools gives C:\Tools\配方\. This
     ''' line only builds the string; nothing here creates the folder.
     ''' </summary>
-    Dim forlumaPath As String = Application.StartupPath & "\配方\"
+    Dim formulaPath As String = Application.StartupPath & "\配方\"
     ''' <summary>
     ''' False until set.
     ''' </summary>

@@ -21,7 +21,7 @@ Partial Public Class mt
     ''' Recipe files live in this folder beside the executable; the trailing backslash lets a file
     ''' name be appended directly.
     ''' </summary>
-    Private forlumaPath As String = Application.StartupPath & "\配方\"
+    Private formulaPath As String = Application.StartupPath & "\配方\"
     Private partName As String() = Split("头|胸|腕|腰|腿", "|")
     '过滤好的装备数据
     Private sbs(4) As BindingSource

@@ -5,7 +5,7 @@ Imports System.Xml
 Partial Public Class mt
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub mt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The database must exist before any table adapter runs; otherwise the fills below would
         ' fail, so the program quits here.
@@ -79,7 +79,7 @@ Partial Public Class mt
         getSkillCount()
 
         fTitle = Application.ProductName + " V" + Application.ProductVersion + "　Design：Dranelor　QQ群：100000 / 100000001"
-        CreateDirtory(forlumaPath)
+        CreateDirectory(formulaPath)
 
         Me.Text = fTitle
 
@@ -90,7 +90,7 @@ Partial Public Class mt
         ' args(1). FileInfo turns a relative path into a full one.
         If args.Length > 1 Then
             Dim file As New System.IO.FileInfo(args(1))
-            loadFormura(file.FullName)
+            loadFormula(file.FullName)
 
         End If
         ' The form is shown only after a passed build has been loaded. The update check starts
@@ -100,7 +100,7 @@ Partial Public Class mt
     End Sub
 
     '为每个装备格子写装备数据
-    Sub changeEquit(ByVal a As Int16)
+    Sub changeEquip(ByVal a As Int16)
         ' a is the slot number, 1 to 5. Current is only read after Count confirms the filtered
         ' list has a row.
         Dim b = ES(a).Current

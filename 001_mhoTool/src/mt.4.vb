@@ -69,7 +69,7 @@ Partial Public Class mt
         If e.ColumnIndex >= 0 And e.RowIndex >= 0 Then
             If e.Button = Windows.Forms.MouseButtons.Left Then
                 ' equip is 1-based, indexed by grid row plus one.
-                changeEquit(e.RowIndex + 1)
+                changeEquip(e.RowIndex + 1)
             Else
                 For i = 1 To 8
                     DGV_equip(i, e.RowIndex).Value = ""

@@ -20,7 +20,7 @@ Partial Public Class mt
         getSkillCount()
     End Sub
     '点击小球的时候点一下增加，点x一下清空
-    Private Sub Button1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles B_b1.MouseUp, B_b2.MouseUp, B_b3.MouseUp, B_b4.MouseUp, B_b5.MouseUp, B_b6.MouseUp, B_b7.MouseUp
+    Private Sub B_b1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles B_b1.MouseUp, B_b2.MouseUp, B_b3.MouseUp, B_b4.MouseUp, B_b5.MouseUp, B_b6.MouseUp, B_b7.MouseUp
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ' Tag holds the slot number; left click places the current ball, right click empties
             ' the slot.
@@ -199,31 +199,31 @@ Partial Public Class mt
     '读取
     Private Sub 读取ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 读取ToolStripMenuItem.Click
         Dim ofd As New OpenFileDialog()
-        ofd.InitialDirectory = forlumaPath
+        ofd.InitialDirectory = formulaPath
         ofd.Filter = "配方|*.mt"
         ofd.RestoreDirectory = True
         If ofd.ShowDialog() = DialogResult.OK Then
 
-            loadFormura(ofd.FileName)
+            loadFormula(ofd.FileName)
         End If
     End Sub
     '保存
     Private Sub 保存ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 保存ToolStripMenuItem.Click
-        saveForluma()
+        saveFormula()
     End Sub
     '另存为
     Private Sub 另存为ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 另存为ToolStripMenuItem.Click
-        saveForlumaAs()
+        saveFormulaAs()
     End Sub
 
     Private Sub 退出ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 退出ToolStripMenuItem.Click
         Application.Exit()
     End Sub
 
-    Public Sub saveForluma()
+    Public Sub saveFormula()
         ' An empty name means the set was never saved or loaded, so Save falls back to Save As.
         If saveFileName = "" Then
-            saveForlumaAs()
+            saveFormulaAs()
         Else
             Try
                 ' False overwrites the whole file instead of appending.
@@ -235,9 +235,9 @@ Partial Public Class mt
         End If
     End Sub
 
-    Public Sub saveForlumaAs()
+    Public Sub saveFormulaAs()
         Dim sfd As New SaveFileDialog()
-        sfd.InitialDirectory = forlumaPath
+        sfd.InitialDirectory = formulaPath
         sfd.Filter = "配方|*.mt"
         sfd.Title = "另存配方"
         ' The suggested file name is "MHO配方-" followed by the set's name.
@@ -280,7 +280,7 @@ Partial Public Class mt
 
 
     ''' <summary>
-    ''' The file is one line of fields split on "|", read back by position in loadFormura: 0 header,
+    ''' The file is one line of fields split on "|", read back by position in loadFormula: 0 header,
     ''' 1–4 texts, 5–9 equipment ids, 10–19 balls 1–5 as id/level pairs, 20–23 the two stones, 24–27
     ''' balls 6 and 7. Changing the order here means changing every index there.
     ''' </summary>
@@ -300,14 +300,14 @@ Partial Public Class mt
         For i = 1 To 2
             data = data & "|" & stone(i, 1) & "|" & stone(i, 2)
         Next
-        ' Balls 6 and 7 stay at the end; loadFormura reads them only when the file has more than
+        ' Balls 6 and 7 stay at the end; loadFormula reads them only when the file has more than
         ' 24 and 26 fields, so files without them still load.
         data = data & "|" & ball(6, 1) & "|" & ball(6, 2)
         data = data & "|" & ball(7, 1) & "|" & ball(7, 2)
         Return data
     End Function
 
-    Public Sub loadFormura(ByVal fileName As String)
+    Public Sub loadFormula(ByVal fileName As String)
         Dim sr As IO.StreamReader = Nothing
         '如果未找到文件则提示。
         If My.Computer.FileSystem.FileExists(fileName) = False Then

@@ -6,7 +6,7 @@ Imports System.Threading.Tasks
 Partial Public Class mt
     Inherits System.Windows.Forms.Form
 
-    Public Sub CreateDirtory(path As String)
+    Public Sub CreateDirectory(path As String)
         If Not File.Exists(path) Then
             Dim dirArray() As String = path.Split("\")
             Dim dirTemp As String = String.Empty
@@ -164,7 +164,7 @@ Partial Public Class mt
             setTitle()
             If MsgBox("检测到新版，是否马上关闭装配器进行更新？", MsgBoxStyle.OkCancel, "更新提示") = MsgBoxResult.Ok Then
                 Process.Start(upFilePath, "1")
-                Me.BeginInvoke(New myInvoke(AddressOf closeFOR))
+                Me.BeginInvoke(New myInvoke(AddressOf closeForm))
             End If
         Else
             verInto = "[最新版]"
@@ -174,7 +174,7 @@ Partial Public Class mt
     End Sub
 
     Public Delegate Sub myInvoke()
-    Private Sub closeFOR()
+    Private Sub closeForm()
         Me.Close()
     End Sub
 
@@ -337,7 +337,7 @@ Partial Public Class mt
         Dim x As Integer = e.ColumnIndex
         Dim y As Integer = e.RowIndex
         If x < 0 Or y < 0 Then Exit Sub
-        changeEquit(sender.Tag)
+        changeEquip(sender.Tag)
     End Sub
 
 

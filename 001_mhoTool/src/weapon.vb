@@ -77,14 +77,14 @@ Public Class weapon
     ''' Keys each node by its WID, so Node.Name carries the WID back to changeWeapon. It then
     ''' recurses into every row whose 派生武器 points at this weapon.
     ''' </summary>
-    Function addNotes(WID As Long, note As Object)
+    Function addNodes(WID As Long, nodes As Object)
         Dim name = MhotDataSet.weapon.Select("WID=" & WID)(0)!name
-        Dim wnote = note.Add(WID, name)
+        Dim wNode = nodes.Add(WID, name)
 
-        wnote.EnsureVisible()
-        Dim noteChild = MhotDataSet.weapon.Select("派生武器=" & WID)
-        For i = 0 To noteChild.Count - 1
-            addNotes(noteChild(i)!WID, wnote.Nodes)
+        wNode.EnsureVisible()
+        Dim childRows = MhotDataSet.weapon.Select("派生武器=" & WID)
+        For i = 0 To childRows.Count - 1
+            addNodes(childRows(i)!WID, wNode.Nodes)
         Next
     End Function
     Private Sub CB_type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_type.SelectedIndexChanged
@@ -94,7 +94,7 @@ Public Class weapon
         Dim wNodes = MhotDataSet.weapon.Select("type='" & CB_type.Text & "'  and (派生名称 IS NULL or 派生名称='')")
         TV1.Nodes.Clear()
         For i = 0 To wNodes.Count - 1
-            addNotes(wNodes(i)!WID.ToString, TV1.Nodes)
+            addNodes(wNodes(i)!WID.ToString, TV1.Nodes)
         Next
         ' A type with no root rows would fail here.
         changeWeapon(TV1.Nodes(0).Name)
