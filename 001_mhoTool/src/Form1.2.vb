@@ -37,12 +37,6 @@ Partial Public Class Form1
         nb(4) = NUD_b4
         nb(5) = NUD_b5
 
-        ES(1) = ES1
-        ES(2) = ES2
-        ES(3) = ES3
-        ES(4) = ES4
-        ES(5) = ES5
-
         ' One row per body slot. Rows 0 to 4 are labelled head, chest, arms, waist and legs.
         For r As Integer = 1 To 5
             DGV_equip.Rows.Add()

@@ -351,14 +351,13 @@ Partial Public Class Form1
         If e.ColumnIndex >= 0 And e.RowIndex >= 0 Then
             ' Plus one turns the SBS0 position into the 1-based sID.
             Dim skillID As Long = getSkillNO(DGV1(0, e.RowIndex).Value) + 1
-            Dim i As Integer, skillCap As Object
+            Dim i As Integer
             DGV_sCap.Rows.Clear()
             CBS2.Filter = "sID=" & skillID
             For i = 0 To CBS2.Count - 1
                 DGV_sCap.Rows.Add()
                 DGV_sCap(0, i).Value = SBS0(skillID - 1).Item("fullname")
-                skillCap = CBS2(i).Item("point")
-                DGV_sCap(1, i).Value = skillCap
+                DGV_sCap(1, i).Value = CBS2(i).Item("point")
                 DGV_sCap(2, i).Value = CBS2(i).Item("skill")
                 DGV_sCap(3, i).Value = CBS2(i).Item("cap")
             Next

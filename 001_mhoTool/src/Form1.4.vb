@@ -183,7 +183,6 @@ Partial Public Class Form1
     End Function
 
     Sub loadFormula(fileName As String)
-        Dim sr As StreamReader = Nothing
         If My.Computer.FileSystem.FileExists(fileName) = False Then
             MsgBox("未找到配方文件，请确认文件是否存在。", , "读取文件错误")
             Exit Sub

@@ -60,7 +60,6 @@ Partial Public Class mt
         bb(1) = B_b1 : bb(2) = B_b2 : bb(3) = B_b3 : bb(4) = B_b4 : bb(5) = B_b5 : bb(6) = B_b6 : bb(7) = B_b7
         nb(1) = NUD_b1 : nb(2) = NUD_b2 : nb(3) = NUD_b3 : nb(4) = NUD_b4 : nb(5) = NUD_b5 : nb(6) = NUD_b6 : nb(7) = NUD_b7
 
-        ES(1) = ES1 : ES(2) = ES2 : ES(3) = ES3 : ES(4) = ES4 : ES(5) = ES5
 
 
         ' This creates one row per armour part in each grid. Slot i in the other methods writes to

@@ -103,12 +103,10 @@ Partial Public Class mt
             ' Rows are cleared first so row i lines up with CBS2 item i.
             DGV_sCap.Rows.Clear()
             CBS2.Filter = "sID=" & sID
-            Dim point
             For i = 0 To CBS2.Count - 1
                 DGV_sCap.Rows.Add()
                 DGV_sCap.Item(0, i).Value = SBS0(sID - 1).item("fullname")
-                point = CBS2.Item(i).item("point")
-                DGV_sCap.Item(1, i).Value = point
+                DGV_sCap.Item(1, i).Value = CBS2.Item(i).item("point")
                 DGV_sCap.Item(2, i).Value = CBS2.Item(i).item("skill")
                 DGV_sCap.Item(3, i).Value = CBS2.Item(i).item("cap")
             Next
@@ -308,7 +306,6 @@ Partial Public Class mt
     End Function
 
     Public Sub loadFormula(ByVal fileName As String)
-        Dim sr As IO.StreamReader = Nothing
         '如果未找到文件则提示。
         If My.Computer.FileSystem.FileExists(fileName) = False Then
             MsgBox("未找到配方文件，请确认文件是否存在。", MsgBoxStyle.OkOnly, "读取文件错误")

@@ -71,9 +71,9 @@ Partial Public Class mt
     Public Sub dlUpfile()
         dlStart = 1
         File.Delete(XmlFilePath)
-        Dim dlTask As Task = Task.Factory.StartNew(Sub()
-                                                       downloadFile(XmlFileUrl, XmlFilePath)
-                                                   End Sub)
+        Task.Factory.StartNew(Sub()
+                                  downloadFile(XmlFileUrl, XmlFilePath)
+                              End Sub)
     End Sub
 
     Public Sub downloadFile(ByVal uri As String, ByVal fileName As String)
@@ -85,7 +85,7 @@ Partial Public Class mt
             If dlStart = 1 Then
                 checkVer()
                 dlStart = 2
-            ElseIf String.Equals(fileMD5(upFilePath), CStr(upFileMD5).Trim(), StringComparison.OrdinalIgnoreCase) Then
+            ElseIf String.Equals(fileMD5(upFilePath), upFileMD5.Trim(), StringComparison.OrdinalIgnoreCase) Then
                 checkVer2()
             Else
                 Try

@@ -77,7 +77,7 @@ Public Class weapon
     ''' Keys each node by its WID, so Node.Name carries the WID back to changeWeapon. It then
     ''' recurses into every row whose 派生武器 points at this weapon.
     ''' </summary>
-    Function addNodes(WID As Long, nodes As Object)
+    Sub addNodes(WID As Long, nodes As Object)
         Dim name = MhotDataSet.weapon.Select("WID=" & WID)(0)!name
         Dim wNode = nodes.Add(WID, name)
 
@@ -86,7 +86,7 @@ Public Class weapon
         For i = 0 To childRows.Count - 1
             addNodes(childRows(i)!WID, wNode.Nodes)
         Next
-    End Function
+    End Sub
     Private Sub CB_type_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CB_type.SelectedIndexChanged
         BS_weapon.Filter = "type='" & CB_type.Text & "'"
 
@@ -127,15 +127,15 @@ Public Class weapon
             For i = 0 To 5
                 ' Raw values are scaled to the 200-pixel bar, e.g. 2,500,000 / 25000 = 100 px,
                 ' half the bar. Index 0 reads column 23 and index 5 reads column 18.
-                zwValue(i) = CType(qd(23 - i) / 25000, Single)
+                zwValue(i) = qd(23 - i) / 25000
 
             Next
             ' The checkbox adds 500000 to the limit, which is 20 more pixels. Everything right of
             ' the limit is painted black below.
             If CB_zw.Checked Then
-                zwValue(6) = CType((qd(17) + 500000) / 25000, Single)
+                zwValue(6) = (qd(17) + 500000) / 25000
             Else
-                zwValue(6) = CType(qd(17) / 25000, Single)
+                zwValue(6) = qd(17) / 25000
             End If
 
         g.Clear(Color.Black)         '绘制背景
