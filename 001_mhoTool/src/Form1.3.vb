@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Public Function getValue(ByVal eData) As Long
         Dim holeNum, s1Point, SPF1, SPF2, SPF3, upgradeSPF, getSkillPoint, getSkillPointF As Long

@@ -1,7 +1,6 @@
 Imports System.IO
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Escapes text for a BindingSource Filter LIKE pattern. Wildcards and brackets are wrapped in

@@ -1,5 +1,4 @@
 Partial Class mt
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label

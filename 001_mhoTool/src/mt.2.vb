@@ -1,5 +1,4 @@
 Partial Public Class mt
-    Inherits System.Windows.Forms.Form
 
     'Windows 窗体设计器所必需的
 
@@ -36,7 +35,6 @@ Partial Public Class mt
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Finally makes the base form dispose even if disposing the components throws.
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()

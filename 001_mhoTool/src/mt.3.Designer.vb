@@ -1,5 +1,4 @@
 Partial Class mt
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents SBS0 As System.Windows.Forms.BindingSource
     Friend WithEvents T_s3 As System.Windows.Forms.TextBox

@@ -3,7 +3,6 @@ Imports System.Data.OleDb
 Imports System.Xml
 
 Partial Public Class mt
-    Inherits System.Windows.Forms.Form
 
     Private Sub mt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

@@ -1,5 +1,4 @@
 Partial Class mt
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents 怪物肉质查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon

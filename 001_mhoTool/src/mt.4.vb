@@ -1,7 +1,6 @@
 Imports System.ComponentModel
 
 Partial Public Class mt
-    Inherits System.Windows.Forms.Form
 
     Function getValue(eData As Object) As Single
         Dim stoneValue(4) As Single

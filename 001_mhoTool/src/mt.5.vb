@@ -1,5 +1,4 @@
 Partial Public Class mt
-    Inherits Form
 
     '执行滚球加减
     Public Sub changeBall(ByVal a As Long)

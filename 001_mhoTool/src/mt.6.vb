@@ -4,7 +4,6 @@ Imports System.Xml
 Imports System.Threading.Tasks
 
 Partial Public Class mt
-    Inherits System.Windows.Forms.Form
 
     Public Sub CreateDirectory(path As String)
         If Not File.Exists(path) Then

@@ -1,7 +1,6 @@
 Imports System.Net
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class mt
-    Inherits System.Windows.Forms.Form
 
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
@@ -45,9 +44,6 @@ Partial Public Class mt
     '声明数组，用于显示宝玉信息
     '声明数组，用于显示摩古龙石信息
     '将按钮、数字框、CheckBox放入数组中，以便于统一调用、赋值等
-    ''' <summary>
-    ''' start begins as False, so any check on it reads False until code sets it.
-    ''' </summary>
     Dim start As Boolean
 
     '保存文件的时候的文件名
@@ -59,36 +55,20 @@ Partial Public Class mt
 
     '软件升级用到的一些参数们
     Dim upFileName As String
-    ''' <summary>
-    ''' Each upgrade string starts as Nothing, and the same difference between = "" and a member
-    ''' call applies to all of them.
-    ''' </summary>
     Dim upFilePath As String
     Dim upFileUrl As String
     Dim upFileVerNew As String
     Dim upFileMD5 As String
 
-    ''' <summary>
-    ''' These strings also start as Nothing until set.
-    ''' </summary>
     Dim XmlFileName As String
     Dim XmlFilePath As String
     Dim XmlFileUrl As String
     Dim verNew As String
-    ''' <summary>
-    ''' isNewVer begins as False.
-    ''' </summary>
     Dim isNewVer As Boolean
-    ''' <summary>
-    ''' dlStart begins at 0.
-    ''' </summary>
     Dim dlStart As Long
     Dim dlUrl As String
     '当前版本和升级压缩包解压的文件夹的路径
     Dim verInto As String
-    ''' <summary>
-    ''' unzipFilePath is Nothing until it is set.
-    ''' </summary>
     Dim unzipFilePath As String
 
 
